@@ -1,6 +1,6 @@
 Public Class Data1Tests
 
-    Private Shared Sub add(ByVal f As Data1, ByVal amount As String, ByVal description As String)
+    Friend Shared Sub add(ByVal f As Data1, ByVal amount As String, ByVal description As String)
         f.TextBox1.Text = amount
         f.TextBox2.Text = description
         f.Add.PerformClick()
