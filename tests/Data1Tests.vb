@@ -8,11 +8,8 @@ Public Class Data1Tests
 
     <Fact>
     Public Sub Records_are_added_refused_and_deleted_and_the_main_window_follows()
-        Dim ui As New UI()
+        Dim ui As New UI(True)
         Dim listed As String() = Nothing
-        For Each folder In {"income", "spending", "saving"}
-            Directory.CreateDirectory(Path.Combine(UI.Base, Date.Today.Year & Date.Today.Month, folder))
-        Next
         ui.Answer(Of Data1)(Sub(f) add(f, "500", "Rent/May")) _
           .Answer(Of Data1)(Sub(f) add(f, "500", "Rent May")) _
           .Message(DialogResult.OK) _
@@ -36,6 +33,6 @@ Public Class Data1Tests
                End Sub)
         Assert.Equal({"500 Rent May"}, listed)
         Assert.Equal({"Duplicates not allowed", "amount should be numeric with no decimals", "Delete Checked Data records? Please Confirm."}, ui.Messages)
-        Assert.Equal({"Rent May___500.xml"}, Directory.GetFiles(Path.Combine(UI.Base, Date.Today.Year & Date.Today.Month, "spending")).Select(AddressOf Path.GetFileName))
+        Assert.Equal({"Rent May___500.xml"}, Directory.GetFiles(Path.Combine(UI.Month, "spending")).Select(AddressOf Path.GetFileName))
     End Sub
 End Class

@@ -5,24 +5,22 @@ Public Class Form1Tests
     <Fact>
     Public Sub New_month_without_previous_month_gets_the_default_categories()
         Dim ui As New UI()
-        Dim month As String = Path.Combine(UI.Base, Date.Today.Year & Date.Today.Month)
         ui.Answer(Of new_month2)(Sub(f) f.Button1.PerformClick()) _
           .Message(DialogResult.OK) _
           .Answer(Of new_month1)(Sub(f) f.Button2.PerformClick())
         ui.Run(Sub() Form1.Show())
         Assert.Equal({"Previous month doesn't exist, Copying default Categories"}, ui.Messages)
-        Assert.Equal(15, Directory.GetFiles(Path.Combine(month, "spending")).Length)
-        Assert.Equal(9, Directory.GetFiles(Path.Combine(month, "saving")).Length)
-        Assert.Empty(Directory.GetFiles(Path.Combine(month, "income")))
+        Assert.Equal(15, Directory.GetFiles(Path.Combine(UI.Month, "spending")).Length)
+        Assert.Equal(9, Directory.GetFiles(Path.Combine(UI.Month, "saving")).Length)
+        Assert.Empty(Directory.GetFiles(Path.Combine(UI.Month, "income")))
         Assert.True(Directory.Exists(Path.Combine(UI.Base, "saving_acc")))
     End Sub
 
     <Fact>
     Public Sub January_copies_December_and_adds_its_saving_budgets_to_the_totals()
-        Dim ui As New UI()
+        Dim ui As New UI(True)
         Dim december As String = Path.Combine(UI.Base, "202412")
         For Each folder In {"income", "spending", "saving"}
-            Directory.CreateDirectory(Path.Combine(UI.Base, Date.Today.Year & Date.Today.Month, folder))
             Directory.CreateDirectory(Path.Combine(december, folder))
         Next
         Directory.CreateDirectory(Path.Combine(UI.Base, "saving_acc"))

@@ -9,12 +9,18 @@ Imports System.Threading
 ''' </summary>
 Friend Class UI
     Public Shared ReadOnly Base As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "Save2Spend by EvraNo LLC")
+    Public Shared ReadOnly Month As String = Path.Combine(Base, Date.Today.Year & Date.Today.Month)
     Public ReadOnly Messages As New List(Of String)
     Private ReadOnly steps As New Queue(Of Func(Of Form, Boolean))
+    Private unanswered As String
 
-    Public Sub New()
+    ''' <summary>Empties the data folder; with_month creates this month's folders.</summary>
+    Public Sub New(Optional ByVal with_month As Boolean = False)
         If Directory.Exists(Base) Then Directory.Delete(Base, True)
         Directory.CreateDirectory(Base)
+        For Each folder In {"income", "spending", "saving"}
+            If with_month Then Directory.CreateDirectory(Path.Combine(Month, folder))
+        Next
     End Sub
 
     ''' <summary>
@@ -67,7 +73,10 @@ Friend Class UI
                             idle = 0
                         ElseIf top.Modal Then
                             idle += 1
-                            If idle > 200 Then top.Close()
+                            If idle > 200 Then
+                                unanswered = top.Name
+                                top.Close()
+                            End If
                         End If
                     End Sub
                 timer.Start()
@@ -85,6 +94,7 @@ Friend Class UI
         thread.Start()
         thread.Join()
         If failure IsNot Nothing Then failure.Throw()
+        Assert.Null(unanswered)
         Assert.Empty(steps)
     End Sub
 End Class
