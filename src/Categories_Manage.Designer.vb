@@ -25,6 +25,7 @@ Partial Class categories_manage
         Me.CheckedListBox1 = New System.Windows.Forms.CheckedListBox
         Me.TextBox1 = New System.Windows.Forms.TextBox
         Me.Label1 = New System.Windows.Forms.Label
+        Me.Button1 = New System.Windows.Forms.Button
         Me.SuspendLayout()
         '
         'CheckedListBox1
@@ -53,11 +54,22 @@ Partial Class categories_manage
         Me.Label1.TabIndex = 2
         Me.Label1.Text = "Enter Category Description:"
         '
+        'Button1
+        '
+        Me.Button1.Location = New System.Drawing.Point(166, 112)
+        Me.Button1.Name = "Button1"
+        Me.Button1.Size = New System.Drawing.Size(75, 23)
+        Me.Button1.TabIndex = 3
+        Me.Button1.Text = "Add"
+        Me.Button1.UseVisualStyleBackColor = True
+        '
         'categories_manage
         '
+        Me.AcceptButton = Me.Button1
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(518, 181)
+        Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.TextBox1)
         Me.Controls.Add(Me.CheckedListBox1)
@@ -70,4 +82,5 @@ Partial Class categories_manage
     Friend WithEvents CheckedListBox1 As System.Windows.Forms.CheckedListBox
     Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
     Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Button1 As System.Windows.Forms.Button
 End Class

@@ -92,4 +92,9 @@ Public Class Form1
         open_data1(data1_dir_saving_acc, "savings so far", "Savings so far", _
                    "Each saving category with the total saved in it so far.")
     End Sub
+
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+        categories_manage.ShowDialog()
+        Form1_Load(sender, e)
+    End Sub
 End Class
