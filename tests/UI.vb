@@ -55,8 +55,8 @@ Friend Class UI
     End Sub
 
     ''' <summary>
-    ''' Runs body while the queued steps answer the dialogs, then closes the forms. A dialog that no
-    ''' step answers is closed after ten seconds, and a step left over fails the test.
+    ''' Runs body while the queued steps answer the dialogs, then closes the forms. A form that no
+    ''' step answers is closed after ten seconds, which fails the test, as a step left over does.
     ''' </summary>
     Public Sub Run(ByVal body As Action)
         Dim failure As ExceptionDispatchInfo = Nothing
@@ -71,7 +71,7 @@ Friend Class UI
                         If steps.Count > 0 AndAlso steps.Peek()(top) Then
                             steps.Dequeue()
                             idle = 0
-                        ElseIf top.Modal Then
+                        Else
                             idle += 1
                             If idle > 200 Then
                                 unanswered = top.Name
