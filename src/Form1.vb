@@ -97,4 +97,17 @@ Public Class Form1
         categories_manage.ShowDialog()
         Form1_Load(sender, e)
     End Sub
+
+    ''' <summary>
+    ''' Keeps the password entered in password_entry, unless the user cancelled; an empty one
+    ''' removes the protection.
+    ''' </summary>
+    Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
+        continue_status = True
+        password_entry.ShowDialog()
+        If continue_status Then
+            My.Settings.password = password
+            My.Settings.Save()
+        End If
+    End Sub
 End Class

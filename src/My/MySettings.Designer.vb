@@ -39,6 +39,18 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("")> _
+        Public Property password() As String
+            Get
+                Return CType(Me("password"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("password") = value
+            End Set
+        End Property
     End Class
 End Namespace
 
