@@ -11,14 +11,17 @@ Public Class Data1
 
     Private Sub Add_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Add.Click
         ' The same description and amount give the same file name, so that counts as a duplicate.
-        If IsNumeric(TextBox1.Text) AndAlso System.IO.File.Exists(dir_path & TextBox2.Text.ToString & "___" & CInt(TextBox1.Text.ToString) & ".xml") = True Then
+        ' Only a whole amount in the Integer range is taken.
+        Dim amount As Integer
+        Dim whole As Boolean = Integer.TryParse(TextBox1.Text, Globalization.NumberStyles.Any, Nothing, amount)
+        If whole AndAlso System.IO.File.Exists(dir_path & Regex.Replace(TextBox2.Text.ToString, "[^A-Za-z0-9]", " ") & "___" & amount & ".xml") = True Then
             MsgBox("Duplicates not allowed")
         Else
-            If IsNumeric(TextBox1.Text) Then
+            If whole Then
                 Dim rgx As New Regex("[^A-Za-z0-9]")
                 ' Characters other than letters and digits become spaces so the text fits in a
                 ' file name, e.g. "Rent/May" and "500" give "Rent May___500.xml".
-                Dim sw As New StreamWriter(dir_path & rgx.Replace(TextBox2.Text.ToString, " ") & "___" & CInt(TextBox1.Text.ToString) & ".xml")
+                Dim sw As New StreamWriter(dir_path & rgx.Replace(TextBox2.Text.ToString, " ") & "___" & amount & ".xml")
                 sw.Close()
             Else
                 MsgBox("amount should be numeric with no decimals")

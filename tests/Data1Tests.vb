@@ -15,6 +15,10 @@ Public Class Data1Tests
           .Message(DialogResult.OK) _
           .Answer(Of Data1)(Sub(f) add(f, "a lot", "Food")) _
           .Message(DialogResult.OK) _
+          .Answer(Of Data1)(Sub(f) add(f, "12.5", "Food")) _
+          .Message(DialogResult.OK) _
+          .Answer(Of Data1)(Sub(f) add(f, "3000000000", "Food")) _
+          .Message(DialogResult.OK) _
           .Answer(Of Data1)(Sub(f)
                                 add(f, "40", "Food")
                                 f.ListView1.Items.Cast(Of ListViewItem)().First(Function(i) i.Text = "40").Checked = True
@@ -32,7 +36,8 @@ Public Class Data1Tests
                    Assert.Equal("500", Form1.Label5.Text)
                End Sub)
         Assert.Equal({"500 Rent May"}, listed)
-        Assert.Equal({"Duplicates not allowed", "amount should be numeric with no decimals", "Delete Checked Data records? Please Confirm."}, ui.Messages)
+        Assert.Equal({"Duplicates not allowed", "amount should be numeric with no decimals",
+                      "amount should be numeric with no decimals", "amount should be numeric with no decimals", "Delete Checked Data records? Please Confirm."}, ui.Messages)
         Assert.Equal({"Rent May___500.xml"}, Directory.GetFiles(Path.Combine(UI.Month, "spending")).Select(AddressOf Path.GetFileName))
     End Sub
 End Class
