@@ -9,24 +9,20 @@ Public Class new_month1
         Dim writethis As StreamWriter
         Dim flag As Boolean
         Dim regex1 As Regex
+        Dim amount As Integer
 
         If TextBox3.Text > "" Then
-            If Not IsNumeric(TextBox3.Text) Then
+            If Not Integer.TryParse(TextBox3.Text, Globalization.NumberStyles.Any, Nothing, amount) Then
                 MsgBox("Income dollar amount should be numeric with no decimals")
                 Exit Sub
             End If
 
-            ' The amount lives only in the file name, and the file stays empty. CInt rounds, so
-            ' "1234.6" gives "Income___1235.xml", and a value beyond the Integer range throws.
-            file1 = Form1.data1_dir_income & "Income___" & CInt(TextBox3.Text.ToString) & ".xml"
+            ' The amount lives only in the file name, and the file stays empty. Only a whole
+            ' amount in the Integer range is taken.
+            file1 = Form1.data1_dir_income & "Income___" & amount & ".xml"
 
-            ' This is set before the overwrite prompt, so it keeps the typed value even when the
-            ' user cancels.
-            Form1.total_income = TextBox3.Text.ToString
-
-            ' The amount is part of the name, so this only finds an earlier entry with the same
-            ' rounded amount.
-            If (System.IO.File.Exists(file1)) Then
+            ' The amount is part of the name, so an earlier income is found by its description.
+            If Directory.GetFiles(Form1.data1_dir_income, "Income___*.xml").Length > 0 Then
                 If MsgBox("Income already exists, Overwrite?", MsgBoxStyle.OkCancel) = MsgBoxResult.Ok Then
                     flag = True
                 Else
@@ -40,6 +36,12 @@ Public Class new_month1
                 If IsNumeric(TextBox3.Text) Then
 
                     regex1 = New Regex("[^A-Za-z0-9]")
+                    Form1.total_income = amount
+
+                    ' The earlier income is replaced, not kept beside the new one.
+                    For Each old In Directory.GetFiles(Form1.data1_dir_income, "Income___*.xml")
+                        File.Delete(old)
+                    Next
 
                     ' Opening the writer creates or truncates the file. Closing it right away
                     ' releases the handle.
