@@ -14,14 +14,15 @@ Public Class Data1
         ' Only a whole amount in the Integer range is taken.
         Dim amount As Integer
         Dim whole As Boolean = Integer.TryParse(TextBox1.Text, Globalization.NumberStyles.Any, Nothing, amount)
-        If whole AndAlso System.IO.File.Exists(dir_path & Regex.Replace(TextBox2.Text.ToString, "[^A-Za-z0-9]", " ") & "___" & amount & ".xml") = True Then
+        Dim rgx As New Regex("[^A-Za-z0-9]")
+        ' Characters other than letters and digits become spaces so the text fits in a
+        ' file name, e.g. "Rent/May" and "500" give "Rent May___500.xml".
+        Dim file_name As String = dir_path & rgx.Replace(TextBox2.Text.ToString, " ") & "___" & amount & ".xml"
+        If whole AndAlso System.IO.File.Exists(file_name) = True Then
             MsgBox("Duplicates not allowed")
         Else
             If whole Then
-                Dim rgx As New Regex("[^A-Za-z0-9]")
-                ' Characters other than letters and digits become spaces so the text fits in a
-                ' file name, e.g. "Rent/May" and "500" give "Rent May___500.xml".
-                Dim sw As New StreamWriter(dir_path & rgx.Replace(TextBox2.Text.ToString, " ") & "___" & amount & ".xml")
+                Dim sw As New StreamWriter(file_name)
                 sw.Close()
             Else
                 MsgBox("amount should be numeric with no decimals")

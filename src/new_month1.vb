@@ -10,6 +10,7 @@ Public Class new_month1
         Dim flag As Boolean
         Dim regex1 As Regex
         Dim amount As Integer
+        Dim earlier As String()
 
         If TextBox3.Text > "" Then
             If Not Integer.TryParse(TextBox3.Text, Globalization.NumberStyles.Any, Nothing, amount) Then
@@ -22,7 +23,8 @@ Public Class new_month1
             file1 = Form1.data1_dir_income & "Income___" & amount & ".xml"
 
             ' The amount is part of the name, so an earlier income is found by its description.
-            If Directory.GetFiles(Form1.data1_dir_income, "Income___*.xml").Length > 0 Then
+            earlier = Directory.GetFiles(Form1.data1_dir_income, "Income___*.xml")
+            If earlier.Length > 0 Then
                 If MsgBox("Income already exists, Overwrite?", MsgBoxStyle.OkCancel) = MsgBoxResult.Ok Then
                     flag = True
                 Else
@@ -39,7 +41,7 @@ Public Class new_month1
                     Form1.total_income = amount
 
                     ' The earlier income is replaced, not kept beside the new one.
-                    For Each old In Directory.GetFiles(Form1.data1_dir_income, "Income___*.xml")
+                    For Each old In earlier
                         File.Delete(old)
                     Next
 
