@@ -5,13 +5,13 @@ Public Class new_month2
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim fname As String
-        Dim dirinfo As DirectoryInfo
-        Dim finfo2 As FileInfo
-        Dim finfo1 As FileInfo
-        Dim dir2 As DirectoryInfo
-        Dim file_select As FileInfo()
+        Dim prev_spending_dir As DirectoryInfo
+        Dim saving_file As FileInfo
+        Dim spending_file As FileInfo
+        Dim prev_saving_dir As DirectoryInfo
+        Dim prev_saving_files As FileInfo()
 
-        Dim file_select2 As FileInfo()
+        Dim prev_spending_files As FileInfo()
         Dim prev_month As String
         Dim overwrite_allow As Boolean
 
@@ -46,39 +46,39 @@ Public Class new_month2
                 ' Only the month folder is checked. GetFiles below throws if its spending or
                 ' saving subfolder is missing.
                 If Directory.Exists(Form1.data1_dir_base & prev_month) Then
-                    dirinfo = New DirectoryInfo(Form1.data1_dir_base & prev_month & "\spending\")
-                    file_select2 = dirinfo.GetFiles("*.xml")
-                    For Each finfo1 In file_select2
-                        File.Copy(Form1.data1_dir_base & prev_month & "\spending\" & finfo1.Name, Form1.data1_dir_spending & finfo1.Name, True)
+                    prev_spending_dir = New DirectoryInfo(Form1.data1_dir_base & prev_month & "\spending\")
+                    prev_spending_files = prev_spending_dir.GetFiles("*.xml")
+                    For Each spending_file In prev_spending_files
+                        File.Copy(Form1.data1_dir_base & prev_month & "\spending\" & spending_file.Name, Form1.data1_dir_spending & spending_file.Name, True)
                     Next
-                    dir2 = New DirectoryInfo(Form1.data1_dir_base & prev_month & "\saving\")
-                    file_select = dir2.GetFiles("*.xml")
+                    prev_saving_dir = New DirectoryInfo(Form1.data1_dir_base & prev_month & "\saving\")
+                    prev_saving_files = prev_saving_dir.GetFiles("*.xml")
                     ' Each copied saving budget is also added to that category's running total in
                     ' data1_dir_saving_acc. The amounts live in the file names, and the files are
                     ' written empty.
-                    For Each finfo2 In file_select
-                        File.Copy(Form1.data1_dir_base & prev_month & "\saving\" & finfo2.Name, Form1.data1_dir_saving & finfo2.Name, True)
+                    For Each saving_file In prev_saving_files
+                        File.Copy(Form1.data1_dir_base & prev_month & "\saving\" & saving_file.Name, Form1.data1_dir_saving & saving_file.Name, True)
 
                         Dim amount As Integer
-                        Dim amount1 As Integer
+                        Dim saved_amount As Integer
 
-                        amount = amt(finfo2.Name)
+                        amount = amt(saving_file.Name)
 
                         Dim saved_acc_dir As New DirectoryInfo(Form1.data1_dir_saving_acc)
                         ' Only the first file matching the category name is read.
-                        Dim saved_acc_file = saved_acc_dir.GetFiles(desc(finfo2.Name) & "___*.xml")
+                        Dim saved_acc_file = saved_acc_dir.GetFiles(desc(saving_file.Name) & "___*.xml")
                         If saved_acc_file.Count > 0 Then
-                            amount1 = amt(saved_acc_file(0).Name)
+                            saved_amount = amt(saved_acc_file(0).Name)
                             ' The total file is deleted and recreated under a new name. For
                             ' example, a 50 budget and "Travel Savings___200.xml" give "Travel
                             ' Savings___250.xml".
                             File.Delete(Form1.data1_dir_saving_acc & saved_acc_file(0).Name)
-                            Dim myFile10 As System.IO.StreamWriter = System.IO.File.CreateText(Form1.data1_dir_saving_acc & desc(finfo2.Name) & "___" & amount + amount1 & ".xml")
+                            Dim myFile10 As System.IO.StreamWriter = System.IO.File.CreateText(Form1.data1_dir_saving_acc & desc(saving_file.Name) & "___" & amount + saved_amount & ".xml")
                             myFile10.Close()
                         Else
                             ' The first saving for a category starts its total at this month's
                             ' budget.
-                            Dim myFile10 As System.IO.StreamWriter = System.IO.File.CreateText(Form1.data1_dir_saving_acc & desc(finfo2.Name) & "___" & amount & ".xml")
+                            Dim myFile10 As System.IO.StreamWriter = System.IO.File.CreateText(Form1.data1_dir_saving_acc & desc(saving_file.Name) & "___" & amount & ".xml")
                             myFile10.Close()
                         End If
 
@@ -161,7 +161,7 @@ Public Class new_month2
         Me.Close()
     End Sub
 
-    Private Sub new_month1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub new_month2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Pressing Enter runs the Continue handler.
         Me.AcceptButton = Button1
     End Sub
