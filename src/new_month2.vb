@@ -17,10 +17,10 @@ Public Class new_month2
 
         ' January rolls back to December of the prior year, so year 2024 and month 1 give
         ' "202312". Other months keep sel_year and append the month number minus one.
-        If CInt(Form1.sel_month) = 1 Then
-            prev_month = CStr(CInt(Form1.sel_year) - 1) & "12"
+        If Form1.sel_month = 1 Then
+            prev_month = (Form1.sel_year - 1) & "12"
         Else
-            prev_month = Form1.sel_year & CStr(CInt(Form1.sel_month) - 1)
+            prev_month = Form1.sel_year & (Form1.sel_month - 1)
         End If
         ' With the box unchecked nothing is created or copied and the dialog just closes.
         If CheckBox1.Checked = True Then
