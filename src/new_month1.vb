@@ -1,14 +1,10 @@
-Imports System
 Imports System.IO
-Imports System.Xml
-Imports System.Text.RegularExpressions
 
 Public Class new_month1
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim file1, date1 As String
+        Dim file1 As String
         Dim writethis As StreamWriter
         Dim flag As Boolean
-        Dim regex1 As Regex
         Dim amount As Integer
         Dim earlier As String()
 
@@ -37,7 +33,6 @@ Public Class new_month1
             If flag = True Then
                 If IsNumeric(TextBox3.Text) Then
 
-                    regex1 = New Regex("[^A-Za-z0-9]")
                     Form1.total_income = amount
 
                     ' The earlier income is replaced, not kept beside the new one.
