@@ -2,9 +2,9 @@ Imports System.IO
 
 Public Class new_month1
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim file1 As String
+        Dim income_file As String
         Dim writethis As StreamWriter
-        Dim flag As Boolean
+        Dim overwrite_allow As Boolean
         Dim amount As Integer
         Dim earlier As String()
 
@@ -16,21 +16,21 @@ Public Class new_month1
 
             ' The amount lives only in the file name, and the file stays empty. Only a whole
             ' amount in the Integer range is taken.
-            file1 = Form1.data1_dir_income & "Income___" & amount & ".xml"
+            income_file = Form1.data1_dir_income & "Income___" & amount & ".xml"
 
             ' The amount is part of the name, so an earlier income is found by its description.
             earlier = Directory.GetFiles(Form1.data1_dir_income, "Income___*.xml")
             If earlier.Length > 0 Then
                 If MsgBox("Income already exists, Overwrite?", MsgBoxStyle.OkCancel) = MsgBoxResult.Ok Then
-                    flag = True
+                    overwrite_allow = True
                 Else
-                    flag = False
+                    overwrite_allow = False
                 End If
             Else
-                flag = True
+                overwrite_allow = True
             End If
 
-            If flag = True Then
+            If overwrite_allow = True Then
                 If IsNumeric(TextBox3.Text) Then
 
                     Form1.total_income = amount
@@ -42,7 +42,7 @@ Public Class new_month1
 
                     ' Opening the writer creates or truncates the file. Closing it right away
                     ' releases the handle.
-                    writethis = New StreamWriter(file1)
+                    writethis = New StreamWriter(income_file)
                     writethis.Close()
 
                     ' Defaults are seeded only when the spending folder is empty. The saving
