@@ -17,7 +17,7 @@ Public Class Data1
         Dim rgx As New Regex("[^A-Za-z0-9]")
         ' Characters other than letters and digits become spaces so the text fits in a
         ' file name, e.g. "Rent/May" and "500" give "Rent May___500.xml".
-        Dim file_name As String = dir_path & rgx.Replace(TextBox2.Text.ToString, " ") & "___" & amount & ".xml"
+        Dim file_name As String = dir_path & rgx.Replace(TextBox2.Text, " ") & "___" & amount & ".xml"
         If whole AndAlso System.IO.File.Exists(file_name) = True Then
             MsgBox("Duplicates not allowed")
         Else
@@ -65,7 +65,7 @@ Public Class Data1
                 ' All checked files are deleted before the list is reloaded, because the reload
                 ' clears the checked items.
                 For n = 0 To ListView1.CheckedItems.Count - 1
-                    System.IO.File.Delete(dir_path & ListView1.CheckedItems(n).SubItems(1).Text.ToString & "___" & ListView1.CheckedItems(n).Text & ".xml")
+                    System.IO.File.Delete(dir_path & ListView1.CheckedItems(n).SubItems(1).Text & "___" & ListView1.CheckedItems(n).Text & ".xml")
                 Next n
                 listview1_load()
             End If
